@@ -76,4 +76,66 @@ Public Class frm聖書ウインドウ
             MsgBox("選択された聖書情報をコピーしました。", MsgBoxStyle.Information, jcbr)
         End If
     End Sub
+
+    Private Sub KUGdsp()
+        BibleDsp("KUG.mdb")
+    End Sub
+
+    Private Sub SKDdsp()
+        BibleDsp("SKD.mdb")
+    End Sub
+
+    Private Sub SNK3dsp()
+        BibleDsp("SNK3.mdb")
+    End Sub
+
+    Private Sub SNK2dsp()
+        BibleDsp("SNK.mdb")
+    End Sub
+
+    Private Sub TEVdsp()
+        BibleDsp("TEV.mdb")
+    End Sub
+
+    Private Sub NKJdsp()
+        BibleDsp("NKJ.mdb")
+    End Sub
+
+    Private Sub NIVdsp()
+        BibleDsp("NIV.mdb")
+    End Sub
+
+    Private Sub KJVdsp()
+        BibleDsp("KJV.mdb")
+    End Sub
+
+    Private Sub LIBdsp()
+        BibleDsp("LIB.mdb")
+    End Sub
+
+    ''' <summary>
+    ''' Shows the verse CV from the translation's database in the host's Db folder, opened as UseDb
+    ''' opens it; a verse that the database lacks leaves TextBox1 empty.
+    ''' </summary>
+    Private Sub BibleDsp(ByVal strFile As String)
+        FileLoc1 = strJB1Path & "\Db\" & strFile
+        With cNn1
+            .Provider = "Microsoft.Jet.OLEDB.4.0"
+            v = FileLoc1
+            .Properties("Data Source").Value = v
+            v = PassW1
+            .Properties("Jet OLEDB:Database Password").Value = v
+            .Open()
+        End With
+        Dim cmd As New ADODB.Command
+        cmd.ActiveConnection = cNn1
+        cmd.CommandText = "select * From Bible Where CV = ?"
+        cmd.Parameters.Append(cmd.CreateParameter("CV", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, CV))
+        rs = cmd.Execute()
+        If Not rs.EOF Then
+            Me.TextBox1.Text = CV & " " & rs.Fields("Text").Value
+        End If
+        rs.Close()
+        cNn1.Close()
+    End Sub
 End Class

@@ -1,0 +1,3 @@
+Public Class GkPh
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Gk_Timer
+
+End Class

@@ -1,0 +1,3 @@
+Public Class SmallerForm
+
+End Class

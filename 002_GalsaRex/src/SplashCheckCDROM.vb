@@ -1,0 +1,3 @@
+Public Class SplashCheckCDROM
+
+End Class

@@ -1,0 +1,3 @@
+Public Class SplashForm00
+
+End Class

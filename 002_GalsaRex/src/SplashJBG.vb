@@ -1,0 +1,3 @@
+Public Class SplashJBG
+
+End Class

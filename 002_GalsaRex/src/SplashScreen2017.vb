@@ -1,0 +1,3 @@
+Public Class SplashScreen2017
+
+End Class

@@ -1,0 +1,3 @@
+Public Class StartMDI_JB2
+
+End Class

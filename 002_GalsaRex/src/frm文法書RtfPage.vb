@@ -1,0 +1,3 @@
+Public Class frm文法書RtfPage
+
+End Class

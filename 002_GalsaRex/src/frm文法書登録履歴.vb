@@ -1,0 +1,3 @@
+Public Class frm文法書登録履歴
+
+End Class
