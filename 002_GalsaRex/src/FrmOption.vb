@@ -23,9 +23,9 @@ Public Class frm設定
         toolTip1.SetToolTip(LinkLabel2, "ラテン語聖書HPを表示します。")
 
 
-        ' MyABB.ini is read from this fixed folder, while MyReadDb00.ini below comes from the
-        ' application folder.
-        strJB1Path = "C:\solmetix\JB2017"
+        ' MyABB.ini is read from the host's folder (the SolmetixPath setting), while MyReadDb00.ini
+        ' below comes from the application folder.
+        strJB1Path = My.Settings.SolmetixPath & "\JB2017"
 
         f = strJB1Path & "\temp\MyABB.ini"
 

@@ -33,7 +33,7 @@ Public Class JB2_BeginForm000
 
     Private Sub JB3_BeginForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         oMBegin = 1
-        strJB1Path = "c:\solmetix\JB2017"
+        strJB1Path = My.Settings.SolmetixPath & "\JB2017"
         TabControl1.SelectedTab = TabPage2
         Call CheckJxInfo2()
         If JxInfoX Then

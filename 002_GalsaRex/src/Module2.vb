@@ -305,7 +305,7 @@ Module Module2
 
     Public Sub UseDb()
         Dim strJBPath As String = My.Application.Info.DirectoryPath
-        strJB1Path = "C:\solmetix\JB2017"
+        strJB1Path = My.Settings.SolmetixPath & "\JB2017"
         ' FileName1 must already be set by the caller, and this database is opened with PassW1.
         FileLoc1 = strJB1Path & "\Db\" & FileName1
         With cNn1
@@ -377,7 +377,7 @@ Module Module2
     ''' </summary>
     Public Sub CheckDb_JB1st()
         Dim strJBPath As String = My.Application.Info.DirectoryPath
-        strJB1Path = "C:\solmetix\JB2017"
+        strJB1Path = My.Settings.SolmetixPath & "\JB2017"
         FileLoc1 = strJB1Path & "\Db\" & FileName1
 
         i = 1

@@ -203,6 +203,10 @@ Namespace ADODB
                     keys.Add("[" & col.ColumnName & "] IS @o" & i)
                     cmd.Parameters.AddWithValue("@o" & i, row(i, DataRowVersion.Original))
                 Next
+                If sets.Count = 0 Then
+                    row.AcceptChanges()
+                    Exit Sub
+                End If
                 cmd.CommandText = "UPDATE [" & tableName & "] SET " & String.Join(", ", sets) &
                     " WHERE rowid = (SELECT rowid FROM [" & tableName & "] WHERE " & String.Join(" AND ", keys) & " LIMIT 1)"
                 cmd.ExecuteNonQuery()

@@ -1,30 +1,51 @@
 Imports System.Diagnostics
 Imports System.IO
+Imports System.Text
 Imports System.Text.RegularExpressions
 Imports System.Threading
 
 ''' <summary>
-''' Starts one of the suite's programs as a user does (mono, MONO_IOMAP=all, the test's display) in
-''' a copy of the program folder, and looks at its windows through xdotool.
+''' Runs a process of its own in a copy of a program folder, made in bin/ beside the others so that
+''' the folders that the programs find beside theirs are there: one of the suite's programs, started
+''' as a user starts it (mono, MONO_IOMAP=all, the test's display), or a scenario of the tests.
 ''' </summary>
 Public NotInheritable Class ProgramRun
     Implements IDisposable
 
     Public ReadOnly Folder As String
     Private ReadOnly mProcess As Process
+    Private ReadOnly mOutput As New StringBuilder
 
     ''' <summary>
-    ''' prepare gets the copied folder before the program starts, to lay out the test's own data.
+    ''' Starts exe of bin/GalsaRex; prepare gets the copied folder first, to lay out the test's data.
     ''' </summary>
     Public Sub New(ByVal exe As String, Optional ByVal prepare As Action(Of String) = Nothing)
-        Dim bin As String = Path.GetDirectoryName(Path.GetDirectoryName(GetType(ProgramRun).Assembly.Location))
-        Folder = Path.Combine(Path.GetTempPath(), "galsarex-" & Guid.NewGuid().ToString("N"))
-        CopyFolder(bin, Folder)
+        Me.New(ProgramFolder, exe, "", prepare)
+    End Sub
+
+    Private Sub New(ByVal source As String, ByVal exe As String, ByVal args As String, ByVal prepare As Action(Of String))
+        Folder = Path.Combine(BinFolder, "run-" & Guid.NewGuid().ToString("N"))
+        CopyFolder(source, Folder)
         If prepare IsNot Nothing Then prepare(Folder)
-        Dim psi As New ProcessStartInfo("mono", exe) With {.WorkingDirectory = Folder, .UseShellExecute = False}
+        Dim psi As New ProcessStartInfo("mono", exe & " " & args) With {
+            .WorkingDirectory = Folder, .UseShellExecute = False, .RedirectStandardOutput = True}
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
         mProcess = Process.Start(psi)
+        AddHandler mProcess.OutputDataReceived, Sub(s, e)
+                                                    SyncLock mOutput
+                                                        mOutput.AppendLine(e.Data)
+                                                    End SyncLock
+                                                End Sub
+        mProcess.BeginOutputReadLine()
     End Sub
+
+    ''' <summary>
+    ''' Runs a Shared Sub of the tests ("Class.Method") in a copy of the test folder: for a job that
+    ''' ends the program.
+    ''' </summary>
+    Public Shared Function Scenario(ByVal name As String, Optional ByVal prepare As Action(Of String) = Nothing) As ProgramRun
+        Return New ProgramRun(TestProgram.Folder, "GalsaRex.Tests.exe", name, prepare)
+    End Function
 
     Private Shared Sub CopyFolder(ByVal source As String, ByVal target As String)
         Directory.CreateDirectory(target)
@@ -32,9 +53,20 @@ Public NotInheritable Class ProgramRun
             System.IO.File.Copy(file, Path.Combine(target, Path.GetFileName(file)))
         Next
         For Each dir As String In Directory.GetDirectories(source)
-            If Path.GetFileName(dir) <> "tests" Then CopyFolder(dir, Path.Combine(target, Path.GetFileName(dir)))
+            CopyFolder(dir, Path.Combine(target, Path.GetFileName(dir)))
         Next
     End Sub
+
+    ''' <summary>
+    ''' Waits for the process to end and gives what it wrote; Nothing when it is still running.
+    ''' </summary>
+    Public Function WaitForExit(Optional ByVal seconds As Integer = 60) As String
+        If Not mProcess.WaitForExit(seconds * 1000) Then Return Nothing
+        mProcess.WaitForExit()
+        SyncLock mOutput
+            Return mOutput.ToString()
+        End SyncLock
+    End Function
 
     ''' <summary>
     ''' Whether a window whose title matches the pattern (a regular expression) shows within the time.

@@ -3,6 +3,7 @@ Imports Xunit
 ''' <summary>
 ''' Each program starts as the user starts it and shows its first window.
 ''' </summary>
+<Collection("Program")>
 Public Class StartTests
 
     <Fact>

@@ -96,6 +96,15 @@ Namespace My
                 Return CType(Me("QualenixGrMidxConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("C:\solmetix")>  _
+        Public ReadOnly Property SolmetixPath() As String
+            Get
+                Return CType(Me("SolmetixPath"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
