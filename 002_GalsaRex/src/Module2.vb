@@ -64,10 +64,10 @@ Module Module2
         i = 1
         Dim l1 As Long
         Do
-            ' Scans for the last backslash, so f becomes the parent folder with its trailing
-            ' backslash, e.g. "C:\Apps\JB2" gives "C:\Apps\". With no backslash at all, l1 stays 0
-            ' and f is empty.
-            L = InStr(CInt(i), Dt, "\", CompareMethod.Text)
+            ' Scans for the last path separator (a backslash on Windows), so f becomes the parent
+            ' folder with its trailing separator, e.g. "C:\Apps\JB2" gives "C:\Apps\". With no
+            ' separator at all, l1 stays 0 and f is empty.
+            L = InStr(CInt(i), Dt, IO.Path.DirectorySeparatorChar, CompareMethod.Text)
             If L = 0 Then Exit Do
             l1 = L
             i = L + 1

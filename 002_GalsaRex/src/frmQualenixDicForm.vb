@@ -92,7 +92,7 @@ Public Class frmQualenixDicForm
             Exit Sub
         End If
 
-        If Strings.Right(Dt0, 1) = "j" Then Dt = Strings.Left(Dt, Len(Dt) - 1) & "s"
+        If Strings.Right(Dt0, 1) = "j" Then Dt0 = Strings.Left(Dt0, Len(Dt0) - 1) & "s"
         sQualenix = Strings.Left(Dt0, 1).ToLower
         Select Case sQualenix
 
@@ -175,6 +175,7 @@ Public Class frmQualenixDicForm
         ' Rows right after the entry with stnb 0 continue it. With the entry at oID 500, 501 and
         ' 502 at stnb 0 and 503 at stnb 7, ic ends at 2 and RtfData holds three parts.
         Dim nextID As Object = intID + 1
+        Dim nextStnb As Integer
         Do
             Data = "Select * From QualenixDicF1 Where oId =" & LTrim(nextID)
             ' Each step reconnects and rewrites DataQualenix.dbx.
@@ -186,10 +187,10 @@ Public Class frmQualenixDicForm
                 Exit Do
             End If
 
-            Nstnb = rs1.Fields("stnb").Value
+            nextStnb = rs1.Fields("stnb").Value
             QualenixRtf = rs1.Fields("rtf").Value
             rs1.Close()
-            If Nstnb = 0 Then
+            If nextStnb = 0 Then
                 ic = ic + 1
                 nextID = nextID + 1
                 RtfData(ic) = QualenixRtf

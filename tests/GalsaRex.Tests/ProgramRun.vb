@@ -61,7 +61,11 @@ Public NotInheritable Class ProgramRun
     ''' Waits for the process to end and gives what it wrote; Nothing when it is still running.
     ''' </summary>
     Public Function WaitForExit(Optional ByVal seconds As Integer = 60) As String
-        If Not mProcess.WaitForExit(seconds * 1000) Then Return Nothing
+        Dim until As Date = Date.Now.AddSeconds(seconds)
+        Do Until mProcess.HasExited OrElse Date.Now > until
+            Pause()
+        Loop
+        If Not mProcess.HasExited Then Return Nothing
         mProcess.WaitForExit()
         SyncLock mOutput
             Return mOutput.ToString()
@@ -75,10 +79,21 @@ Public NotInheritable Class ProgramRun
         Dim until As Date = Date.Now.AddSeconds(seconds)
         Do
             If HasWindow(pattern) Then Return True
-            Thread.Sleep(500)
+            Pause()
         Loop While Date.Now < until
         Return False
     End Function
+
+    ''' <summary>
+    ''' Waits a little while answering the tests' own window messages: the program asks the owner of
+    ''' the clipboard, which may be the tests' process, for its text.
+    ''' </summary>
+    Private Shared Sub Pause()
+        For n As Integer = 1 To 10
+            Windows.Forms.Application.DoEvents()
+            Thread.Sleep(50)
+        Next
+    End Sub
 
     Public Function HasWindow(ByVal pattern As String) As Boolean
         ' getwindowname reads the UTF-8 title (_NET_WM_NAME); search --name alone misreads Japanese.

@@ -10,7 +10,7 @@ Public Class StartTests
     Public Sub GalsaRexStartsOnTheRegistrationScreenWhileUnregistered()
         Using run As New ProgramRun("GalsaRex.exe")
             Assert.True(run.WaitForWindow("登録画面"))
-            Threading.Thread.Sleep(3000)
+            run.WaitForExit(3)
             Assert.False(run.HasExited)
             Assert.True(run.HasWindow("登録画面"))
             Assert.False(run.HasWindow("^BeginJB2_Form$"))

@@ -38,6 +38,10 @@ Public Module TestProgram
         GalsaRexType(moduleName).GetField(name).SetValue(Nothing, value)
     End Sub
 
+    Public Sub CallShared(ByVal moduleName As String, ByVal name As String)
+        GalsaRexType(moduleName).GetMethod(name).Invoke(Nothing, Nothing)
+    End Sub
+
     Public Function Find(Of T As Control)(ByVal form As Control, ByVal name As String) As T
         Return CType(form.Controls.Find(name, True)(0), T)
     End Function
