@@ -1,13 +1,13 @@
 Partial Public Class GreekKeyForm01
     Inherits System.Windows.Forms.Form
 
-    Private Sub GreekKeyForm01_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub GreekKeyForm01_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Clears the shared open flag once the form has closed, so code reading oMGkey sees 0
         ' while this form is not showing.
         oMGkey = 0
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Marks the form as open. oMGkey stays 1 from load until FormClosed resets it to 0.
         oMGkey = 1
     End Sub

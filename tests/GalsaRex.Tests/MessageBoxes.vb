@@ -2,8 +2,9 @@ Imports System.Reflection
 Imports System.Windows.Forms
 
 ''' <summary>
-''' Answers the program's message boxes as a user does: while it lives, a timer on the test's thread
-''' finds each open box, keeps its text and closes it with the next answer (OK when none is left).
+''' Answers the program's message boxes and input boxes as a user does: while it lives, a timer on
+''' the test's thread finds each open box, keeps its text and closes it with the next answer: a
+''' DialogResult for a message box, the text to type for an input box (OK when none is left).
 ''' </summary>
 Public NotInheritable Class MessageBoxes
     Implements IDisposable
@@ -14,11 +15,11 @@ Public NotInheritable Class MessageBoxes
     Public Shared Echo As Boolean
 
     Public ReadOnly Texts As New List(Of String)
-    Private ReadOnly mAnswers As Queue(Of DialogResult)
+    Private ReadOnly mAnswers As Queue(Of Object)
     Private ReadOnly mTimer As New Timer With {.Interval = 50}
 
-    Public Sub New(ParamArray answers() As DialogResult)
-        mAnswers = New Queue(Of DialogResult)(answers)
+    Public Sub New(ParamArray answers() As Object)
+        mAnswers = New Queue(Of Object)(answers)
         AddHandler mTimer.Tick, AddressOf Answer
         mTimer.Start()
     End Sub
@@ -29,7 +30,12 @@ Public NotInheritable Class MessageBoxes
                 Dim text As String = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
                 Texts.Add(text)
                 If Echo Then Console.WriteLine("MsgBox: " & text.Replace(vbCrLf, " "))
-                box.DialogResult = If(mAnswers.Count > 0, mAnswers.Dequeue(), DialogResult.OK)
+                box.DialogResult = If(mAnswers.Count > 0, CType(mAnswers.Dequeue(), DialogResult), DialogResult.OK)
+            ElseIf box.GetType() Is GetType(Form) AndAlso box.Visible AndAlso box.Modal AndAlso box.DialogResult = DialogResult.None Then
+                ' VB's InputBox: a plain form with its prompt in a label and a text box.
+                Texts.Add(box.Controls.OfType(Of Label)().First().Text)
+                box.Controls.OfType(Of TextBox)().First().Text = CStr(mAnswers.Dequeue())
+                box.DialogResult = DialogResult.OK
             End If
         Next
     End Sub

@@ -1,0 +1,6 @@
+-- Stand-in of the host program JB2017: Db\LIB.mdb, its LIB translation (table Bible: the verse and
+-- its text). A few verses, with a placeholder for their text.
+CREATE TABLE Bible (CV TEXT, Text TEXT);
+INSERT INTO Bible VALUES ('Mat 1:1', '（LIB マタイ1:1）');
+INSERT INTO Bible VALUES ('Mat 5:3', '（LIB マタイ5:3）');
+INSERT INTO Bible VALUES ('Joh 3:16', '（LIB ヨハネ3:16）');
