@@ -191,12 +191,12 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '-----JB2008----対応
-        f = "C:\solmetix\JB2017\Jb2017.exe"
+        f = My.Settings.SolmetixPath & "\JB2017\Jb2017.exe"
         If My.Computer.FileSystem.FileExists(f) Then
             Button4.Enabled = True
             Button1.Enabled = False
         Else
-            f = "C:\solmetix\JB2008\Jb2008.exe"
+            f = My.Settings.SolmetixPath & "\JB2008\Jb2008.exe"
             If My.Computer.FileSystem.FileExists(f) Then
                 Button1.Enabled = True
                 Button4.Enabled = False

@@ -15,6 +15,7 @@ Public NotInheritable Class ProgramRun
     Public ReadOnly Folder As String
     Private ReadOnly mProcess As Process
     Private ReadOnly mOutput As New StringBuilder
+    Private ReadOnly mOutputEnded As New ManualResetEvent(False)
 
     ''' <summary>
     ''' Starts exe of bin/GalsaRex; prepare gets the copied folder first, to lay out the test's data.
@@ -23,15 +24,18 @@ Public NotInheritable Class ProgramRun
         Me.New(ProgramFolder, exe, "", prepare)
     End Sub
 
-    Private Sub New(ByVal source As String, ByVal exe As String, ByVal args As String, ByVal prepare As Action(Of String))
+    Private Sub New(ByVal source As String, ByVal exe As String, ByVal args As String, ByVal prepare As Action(Of String),
+                    Optional ByVal proxy As String = Nothing)
         Folder = Path.Combine(BinFolder, "run-" & Guid.NewGuid().ToString("N"))
         CopyFolder(source, Folder)
         If prepare IsNot Nothing Then prepare(Folder)
         Dim psi As New ProcessStartInfo("mono", exe & " " & args) With {
             .WorkingDirectory = Folder, .UseShellExecute = False, .RedirectStandardOutput = True}
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        If proxy IsNot Nothing Then psi.EnvironmentVariables("http_proxy") = proxy
         mProcess = Process.Start(psi)
         AddHandler mProcess.OutputDataReceived, Sub(s, e)
+                                                    If e.Data Is Nothing Then mOutputEnded.Set()
                                                     SyncLock mOutput
                                                         mOutput.AppendLine(e.Data)
                                                     End SyncLock
@@ -41,10 +45,11 @@ Public NotInheritable Class ProgramRun
 
     ''' <summary>
     ''' Runs a Shared Sub of the tests ("Class.Method") in a copy of the test folder: for a job that
-    ''' ends the program.
+    ''' ends the program; proxy is the http_proxy that it downloads through.
     ''' </summary>
-    Public Shared Function Scenario(ByVal name As String, Optional ByVal prepare As Action(Of String) = Nothing) As ProgramRun
-        Return New ProgramRun(TestProgram.Folder, "GalsaRex.Tests.exe", name, prepare)
+    Public Shared Function Scenario(ByVal name As String, Optional ByVal prepare As Action(Of String) = Nothing,
+                                    Optional ByVal proxy As String = Nothing) As ProgramRun
+        Return New ProgramRun(TestProgram.Folder, "GalsaRex.Tests.exe", name, prepare, proxy)
     End Function
 
     Private Shared Sub CopyFolder(ByVal source As String, ByVal target As String)
@@ -66,7 +71,7 @@ Public NotInheritable Class ProgramRun
             Pause()
         Loop
         If Not mProcess.HasExited Then Return Nothing
-        mProcess.WaitForExit()
+        mOutputEnded.WaitOne(5000)
         SyncLock mOutput
             Return mOutput.ToString()
         End SyncLock

@@ -26,6 +26,7 @@ Public Class RegistrationTests
     End Sub
 
     Private Shared Function OpenScreen() As JB2_BeginForm000
+        UseHost(HostFolder)
         Dim screen As New JB2_BeginForm000
         screen.Show()
         Return screen

@@ -8,7 +8,6 @@ Imports System.Windows.Forms
 Public Module Scenarios
 
     Public Sub Main(ByVal args() As String)
-        UseHost(HostFolder)
         MessageBoxes.Echo = True
         Dim dot As Integer = args(0).LastIndexOf("."c)
         Dim scenario = GetType(Scenarios).Assembly.GetType("GalsaRex.Tests." & args(0).Substring(0, dot), True).GetMethod(args(0).Substring(dot + 1))

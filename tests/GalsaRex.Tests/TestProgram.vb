@@ -19,7 +19,15 @@ Public Module TestProgram
     ''' Points GalsaRex's SolmetixPath setting at a folder: the tests' configuration has none.
     ''' </summary>
     Public Sub UseHost(ByVal folder As String)
-        Dim settings As ApplicationSettingsBase = CType(GalsaRexType("My.MySettings").GetProperty("Default").GetValue(Nothing), ApplicationSettingsBase)
+        UseHost(folder, GetType(GalsaRex.JB2_BeginForm000))
+    End Sub
+
+    ''' <summary>
+    ''' The same for the program of the form given; a scenario of jb2pro3 must not load GalsaRex.exe,
+    ''' which the update replaces.
+    ''' </summary>
+    Public Sub UseHost(ByVal folder As String, ByVal program As Type)
+        Dim settings As ApplicationSettingsBase = CType(program.Assembly.GetType(program.Namespace & ".My.MySettings").GetProperty("Default").GetValue(Nothing), ApplicationSettingsBase)
         settings("SolmetixPath") = folder
     End Sub
 
