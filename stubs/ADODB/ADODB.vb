@@ -230,7 +230,6 @@ Namespace ADODB
     End Class
 
     Public Class Parameter
-        Public Property Name As String
         Public Property Value As Object
     End Class
 
@@ -252,7 +251,7 @@ Namespace ADODB
 
         Public Function CreateParameter(ByVal Name As String, ByVal Type As DataTypeEnum, ByVal Direction As ParameterDirectionEnum,
                                         ByVal Size As Integer, ByVal Value As Object) As Parameter
-            Return New Parameter With {.Name = Name, .Value = Value}
+            Return New Parameter With {.Value = Value}
         End Function
 
         Public Function Execute() As Recordset
