@@ -55,6 +55,8 @@ Public Class frm聖書ウインドウ
         ' Loading leaves no text selected.
         Me.TextBox1.SelectionStart = 0
         Me.TextBox1.SelectionLength = 0
+        ' Mono's TextBox keeps a menu of its own in ContextMenu, which wins over ContextMenuStrip1.
+        Me.TextBox1.ContextMenu = Nothing
 
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
     End Sub
