@@ -1088,7 +1088,7 @@ Partial Class GreekKeyForm01
         Me.RichTextBox62.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.None
         Me.RichTextBox62.Size = New System.Drawing.Size(24, 24)
         Me.RichTextBox62.TabIndex = 0
-        Me.RichTextBox62.Text = "f"
+        Me.RichTextBox62.Text = "v"
         '
         'RichTextBox63
         '
@@ -1101,7 +1101,7 @@ Partial Class GreekKeyForm01
         Me.RichTextBox63.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.None
         Me.RichTextBox63.Size = New System.Drawing.Size(24, 24)
         Me.RichTextBox63.TabIndex = 1
-        Me.RichTextBox63.Text = "F"
+        Me.RichTextBox63.Text = "V"
         '
         'GroupBox33
         '

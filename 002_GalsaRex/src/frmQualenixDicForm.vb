@@ -62,7 +62,9 @@ Public Class frmQualenixDicForm
                 oGreek = sGoR0
                 Exit Sub
             Else
+                rs1.Close()
                 mcfOdC.Close()
+                Exit Sub
             End If
         End If
         oGreek = rs1.Fields("GOr").Value

@@ -74,6 +74,10 @@ Public Class DictionaryTests
         Dim window As frmQualenixDicForm = Open("agape", 26)
         Assert.Equal("この単語は、エントリーされていません。", Find(Of RichTextBox)(window, "RichTextBox1").Text)
         Assert.Equal("agape", Find(Of Label)(window, "Label1").Text)
+        ' Looked up with the flag cleared, an empty result closes the window and reads no field.
+        SetShared("変数フォーム", "OpenMakerOdC", 0)
+        window.UseQualenixDicDb()
+        Assert.True(window.IsDisposed)
     End Sub
 
     <Fact>

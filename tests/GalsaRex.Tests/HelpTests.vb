@@ -118,6 +118,11 @@ Public Class HelpTests
         Next
         Dim signs As 記号の意味 = Open(Of 記号の意味)("オプション", "記号の意味")
         Assert.Equal(0, Find(Of TextBox)(signs, "TextBox1").SelectionLength)
+        ' Each letter key of the keyboard chart shows its own glyphs, small and capital.
+        Dim chart As GreekKeyForm01 = Open(Of GreekKeyForm01)("オプション", "キーボード対応表")
+        For Each key As GroupBox In chart.Controls.OfType(Of GroupBox)().Where(Function(group) group.Text Like "[a-z]")
+            Assert.Equal({key.Text, key.Text.ToUpper()}, key.Controls.Cast(Of Control)().Select(Function(glyph) glyph.Text))
+        Next
     End Sub
 
     <Fact>
