@@ -13,8 +13,9 @@ Public Class Form1
 
     Private Sub getFileWeb()
         Try
-            Dim fileReader As WebClient = New WebClient()
-            fileReader.DownloadFile(WebName1, FileLoc1)
+            Using fileReader As WebClient = New WebClient()
+                fileReader.DownloadFile(WebName1, FileLoc1)
+            End Using
         Catch e As Exception
             MsgBox(e.Message, MsgBoxStyle.Exclamation, "ｻﾝﾌﾟﾙ工房")
             End
@@ -162,7 +163,7 @@ Public Class Form1
         '''''--- プロダクトの更新 ***
         FileName1 = "GalsaRex.exe"
         FileLoc1 = My.Application.Info.DirectoryPath & "\" & FileName1
-        WebName1 = "http://updates.example/jbible/2008/renew/exe/GalsaRex.exe"
+        WebName1 = "https://updates.example/jbible/2008/renew/exe/GalsaRex.exe"
         getFileWeb()
 
         Cursor.Current = Cursors.Default
@@ -246,7 +247,7 @@ Public Class Form1
         ProgressBar1.Value = 4
         FileName1 = "GalsaRex.exe"
         FileLoc1 = My.Application.Info.DirectoryPath & "\" & FileName1
-        WebName1 = "http://updates.example/jbible/2008/renew/exe/2017/GalsaRex.exe"
+        WebName1 = "https://updates.example/jbible/2008/renew/exe/2017/GalsaRex.exe"
         getFileWeb()
 
         Cursor.Current = Cursors.Default
@@ -299,7 +300,7 @@ Public Class Form1
         ProgressBar1.Value = 4
         FileName1 = "GalsaRex.exe"
         FileLoc1 = My.Application.Info.DirectoryPath & "\" & FileName1
-        WebName1 = "http://updates.example/jbible/2008/renew/exe/GalsaRex.exe"
+        WebName1 = "https://updates.example/jbible/2008/renew/exe/GalsaRex.exe"
         getFileWeb()
 
         Cursor.Current = Cursors.Default

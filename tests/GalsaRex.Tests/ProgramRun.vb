@@ -25,7 +25,7 @@ Public NotInheritable Class ProgramRun
     End Sub
 
     Private Sub New(ByVal source As String, ByVal exe As String, ByVal args As String, ByVal prepare As Action(Of String),
-                    Optional ByVal proxy As String = Nothing)
+                    Optional ByVal proxy As String = Nothing, Optional ByVal trust As String = Nothing)
         Folder = Path.Combine(BinFolder, "run-" & Guid.NewGuid().ToString("N"))
         CopyFolder(source, Folder)
         If prepare IsNot Nothing Then prepare(Folder)
@@ -33,6 +33,7 @@ Public NotInheritable Class ProgramRun
             .WorkingDirectory = Folder, .UseShellExecute = False, .RedirectStandardOutput = True}
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
         If proxy IsNot Nothing Then psi.EnvironmentVariables("http_proxy") = proxy
+        If trust IsNot Nothing Then psi.EnvironmentVariables("XDG_CONFIG_HOME") = trust
         mProcess = Process.Start(psi)
         AddHandler mProcess.OutputDataReceived, Sub(s, e)
                                                     If e.Data Is Nothing Then mOutputEnded.Set()
@@ -45,11 +46,12 @@ Public NotInheritable Class ProgramRun
 
     ''' <summary>
     ''' Runs a Shared Sub of the tests ("Class.Method") in a copy of the test folder: for a job that
-    ''' ends the program; proxy is the http_proxy that it downloads through.
+    ''' ends the program; proxy is the http_proxy that it downloads through, trust the folder whose
+    ''' Mono certificate store (.mono/new-certs/Trust) it trusts.
     ''' </summary>
     Public Shared Function Scenario(ByVal name As String, Optional ByVal prepare As Action(Of String) = Nothing,
-                                    Optional ByVal proxy As String = Nothing) As ProgramRun
-        Return New ProgramRun(TestProgram.Folder, "GalsaRex.Tests.exe", name, prepare, proxy)
+                                    Optional ByVal proxy As String = Nothing, Optional ByVal trust As String = Nothing) As ProgramRun
+        Return New ProgramRun(TestProgram.Folder, "GalsaRex.Tests.exe", name, prepare, proxy, trust)
     End Function
 
     Private Shared Sub CopyFolder(ByVal source As String, ByVal target As String)

@@ -8,7 +8,8 @@ Imports Xunit
 
 ''' <summary>
 ''' The updater jb2pro3 (Form1) against the stand-in of the update server, started by the test on
-''' a folder that it lays out. The jobs that download end the program, so they run as scenarios.
+''' a folder that it lays out, with a certificate for updates.example that the scenarios trust: the
+''' program itself comes over https. The jobs that download end the program, so they run as scenarios.
 ''' </summary>
 <Collection("Program")>
 Public Class UpdaterTests
@@ -16,8 +17,10 @@ Public Class UpdaterTests
 
     Private Const Site As String = "jbible/2008/renew/exe/"
     Private ReadOnly Files As String = Path.Combine(Folder, "updates")
+    Private Shared ReadOnly Trust As String = MakeCertificate()
     Private ReadOnly Server As Process
     Private ReadOnly Proxy As String
+    Private ReadOnly Requests As New Text.StringBuilder
 
     Public Sub New()
         Directory.CreateDirectory(Files)
@@ -25,11 +28,42 @@ Public Class UpdaterTests
         free.Start()
         Dim port As Integer = CType(free.LocalEndpoint, IPEndPoint).Port
         free.Stop()
-        Server = Process.Start(New ProcessStartInfo("mono", Path.Combine(BinFolder, "UpdateServer", "UpdateServer.exe") & " " & Files & " " & port) With {
-                               .UseShellExecute = False, .RedirectStandardOutput = True})
-        Server.StandardOutput.ReadLine()
+        Server = Process.Start(New ProcessStartInfo("mono", Path.Combine(BinFolder, "UpdateServer", "UpdateServer.exe") & " " & Files & " " & port &
+                                                    " " & Path.Combine(Trust, "cert.pfx")) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim serving As New Threading.ManualResetEvent(False)
+        AddHandler Server.OutputDataReceived, Sub(s, e)
+                                                   SyncLock Requests
+                                                       Requests.AppendLine(e.Data)
+                                                   End SyncLock
+                                                   serving.Set()
+                                               End Sub
+        Server.BeginOutputReadLine()
+        serving.WaitOne(10000)
         Proxy = "http://127.0.0.1:" & port
     End Sub
+
+    ''' <summary>
+    ''' Makes, with openssl, a certificate for updates.example (cert.pfx) and a folder whose Mono
+    ''' certificate store trusts it; gives the folder.
+    ''' </summary>
+    Private Shared Function MakeCertificate() As String
+        Dim tls As String = Path.Combine(Folder, "tls")
+        Dim store As String = Path.Combine(tls, ".mono", "new-certs", "Trust")
+        Directory.CreateDirectory(store)
+        OpenSsl(tls, "req -x509 -newkey rsa:2048 -nodes -keyout key.pem -out cert.pem -days 2 -subj /CN=updates.example -addext subjectAltName=DNS:updates.example")
+        OpenSsl(tls, "pkcs12 -export -in cert.pem -inkey key.pem -out cert.pfx -passout pass: -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1")
+        File.Copy(Path.Combine(tls, "cert.pem"), Path.Combine(store, OpenSsl(tls, "x509 -hash -noout -in cert.pem").Trim() & ".0"), True)
+        Return tls
+    End Function
+
+    Private Shared Function OpenSsl(ByVal folder As String, ByVal args As String) As String
+        Using tool As Process = Process.Start(New ProcessStartInfo("openssl", args) With {
+                                                 .WorkingDirectory = folder, .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            Dim output As String = tool.StandardOutput.ReadToEnd()
+            tool.WaitForExit()
+            Return output
+        End Using
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Server.Kill()
@@ -100,8 +134,10 @@ Public Class UpdaterTests
         Lay(Site & "2017/jbg/JCBRmpNT.mdb", "dictionary")
         Lay(Site & "GalsaRex.exe", "program for JB2008")
         Lay(Site & "2017/GalsaRex.exe", "program for JB2017")
-        Using run As ProgramRun = ProgramRun.Scenario("UpdaterTests." & scenario, proxy:=Proxy)
+        Using run As ProgramRun = ProgramRun.Scenario("UpdaterTests." & scenario, proxy:=Proxy, trust:=Trust)
             Dim output As String = run.WaitForExit()
+            ' The program came through a CONNECT, over TLS: the request inside holds the path alone.
+            Assert.Contains("GET /" & Site & program & " 200 OK", Requests.ToString())
             Assert.Contains("MsgBox: JBGを" & says, output)
             Assert.Contains("MsgBox: J-ばいぶるGREEKのﾌﾟﾛｸﾞﾗﾑが", output)
             Assert.Contains("progress: 4", output)
@@ -131,7 +167,7 @@ Public Class UpdaterTests
         Next
         Lay(Site & "GalsaRex.exe", "new program")
         Dim prepare As Action(Of String) = Sub(copy) File.WriteAllLines(Path.Combine(copy, "db", "ini", "MyReadDb00.ini"), "111000000100000".Select(Function(c) CStr(c)))
-        Using run As ProgramRun = ProgramRun.Scenario("UpdaterTests.FullUpdate", prepare, Proxy)
+        Using run As ProgramRun = ProgramRun.Scenario("UpdaterTests.FullUpdate", prepare, Proxy, Trust)
             Dim output As String = run.WaitForExit()
             Assert.Contains("MsgBox: J-ばいぶるGREEKのﾌﾟﾛｸﾞﾗﾑが更新されました。ﾌﾟﾛｸﾞﾗﾑを再起動して下さい。", output)
             Assert.Contains("returned, open forms: 0", output)
@@ -140,13 +176,14 @@ Public Class UpdaterTests
             Next
             Assert.Equal("111000000110".Select(Function(c) CStr(c)), File.ReadAllLines(Path.Combine(run.Folder, "db", "ini", "MyReadDb00.ini")))
             Assert.Equal("new program", File.ReadAllText(Path.Combine(run.Folder, "GalsaRex.exe")))
+            Assert.Contains("GET /" & Site & "GalsaRex.exe 200 OK", Requests.ToString())
         End Using
     End Sub
 
     <Fact>
     Public Sub AFileThatTheServerLacksEndsTheProgram()
         Lay(Site & "2017/jbg/JCBRmpNT.mdb", "dictionary")
-        Using run As ProgramRun = ProgramRun.Scenario("UpdaterTests.Update2017", proxy:=Proxy)
+        Using run As ProgramRun = ProgramRun.Scenario("UpdaterTests.Update2017", proxy:=Proxy, trust:=Trust)
             Dim output As String = run.WaitForExit()
             Assert.Contains("MsgBox: The remote server returned an error: (404) Not Found.", output)
             Assert.DoesNotContain("progress", output)
