@@ -7,7 +7,7 @@ Partial Public Class GreekKeyForm01
         oMGkey = 0
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub GreekKeyForm01_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Marks the form as open. oMGkey stays 1 from load until FormClosed resets it to 0.
         oMGkey = 1
     End Sub

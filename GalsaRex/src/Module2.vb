@@ -15,7 +15,7 @@ Module Module2
         ' Each character is written on its own line, giving a 15-line file.
         Dt = "111000000110000"
         For J = 1 To Len(Dt)
-            b = Mid$(Dt, CInt(J), 1)
+            b = Mid$(Dt, J, 1)
             Print(fileNo, b & vbCrLf)
         Next J
         FileClose(fileNo)
@@ -304,7 +304,6 @@ Module Module2
     End Sub
 
     Public Sub UseDb()
-        Dim strJBPath As String = My.Application.Info.DirectoryPath
         strJB1Path = My.Settings.SolmetixPath & "\JB2017"
         ' FileName1 must already be set by the caller, and this database is opened with PassW1.
         FileLoc1 = strJB1Path & "\Db\" & FileName1
@@ -376,46 +375,45 @@ Module Module2
     ''' "LIB.mdb" and i at 10.
     ''' </summary>
     Public Sub CheckDb_JB1st()
-        Dim strJBPath As String = My.Application.Info.DirectoryPath
         strJB1Path = My.Settings.SolmetixPath & "\JB2017"
         FileLoc1 = strJB1Path & "\Db\" & FileName1
 
         i = 1
         FileName1 = "KUG.mdb"
         FileLoc1 = strJB1Path & "\Db\" & FileName1
-        DtNo(CInt(i)) = My.Computer.FileSystem.FileExists(FileLoc1)
+        DtNo(i) = My.Computer.FileSystem.FileExists(FileLoc1)
         i += 1
         FileName1 = "SNK3.mdb"
         FileLoc1 = strJB1Path & "\Db\" & FileName1
-        DtNo(CInt(i)) = My.Computer.FileSystem.FileExists(FileLoc1)
+        DtNo(i) = My.Computer.FileSystem.FileExists(FileLoc1)
         i += 1
         FileName1 = "SKD.mdb"
         FileLoc1 = strJB1Path & "\Db\" & FileName1
-        DtNo(CInt(i)) = My.Computer.FileSystem.FileExists(FileLoc1)
+        DtNo(i) = My.Computer.FileSystem.FileExists(FileLoc1)
         i += 1
         FileName1 = "NKJ.mdb"
         FileLoc1 = strJB1Path & "\Db\" & FileName1
-        DtNo(CInt(i)) = My.Computer.FileSystem.FileExists(FileLoc1)
+        DtNo(i) = My.Computer.FileSystem.FileExists(FileLoc1)
         i += 1
         FileName1 = "TEV.mdb"
         FileLoc1 = strJB1Path & "\Db\" & FileName1
-        DtNo(CInt(i)) = My.Computer.FileSystem.FileExists(FileLoc1)
+        DtNo(i) = My.Computer.FileSystem.FileExists(FileLoc1)
         i += 1
         FileName1 = "KJV.mdb"
         FileLoc1 = strJB1Path & "\Db\" & FileName1
-        DtNo(CInt(i)) = My.Computer.FileSystem.FileExists(FileLoc1)
+        DtNo(i) = My.Computer.FileSystem.FileExists(FileLoc1)
         i += 1
         FileName1 = "NIV.mdb"
         FileLoc1 = strJB1Path & "\Db\" & FileName1
-        DtNo(CInt(i)) = My.Computer.FileSystem.FileExists(FileLoc1)
+        DtNo(i) = My.Computer.FileSystem.FileExists(FileLoc1)
         i += 1
         FileName1 = "SNK.mdb"
         FileLoc1 = strJB1Path & "\Db\" & FileName1
-        DtNo(CInt(i)) = My.Computer.FileSystem.FileExists(FileLoc1)
+        DtNo(i) = My.Computer.FileSystem.FileExists(FileLoc1)
         i += 1
         FileName1 = "LIB.mdb"
         FileLoc1 = strJB1Path & "\Db\" & FileName1
-        DtNo(CInt(i)) = My.Computer.FileSystem.FileExists(FileLoc1)
+        DtNo(i) = My.Computer.FileSystem.FileExists(FileLoc1)
         i += 1
     End Sub
 
@@ -437,14 +435,14 @@ Module Module2
             If Len(cID) = 3 Then cID = "000" & cID
             If Len(cID) = 4 Then cID = "00" & cID
             If Len(cID) = 5 Then cID = "0" & cID
-            Dt1 = CStr(rs.Fields("CV").Value)
+            Dt1 = rs.Fields("CV").Value
             ' After the loop, CV holds the CV value of the last row written.
             CV = Dt1
-            Dt2 = CStr(rs.Fields("GkT").Value)
-            Dt3 = CStr(rs.Fields("GkR").Value)
-            Dt4 = CStr(rs.Fields("Mp").Value)
-            Dt5 = CStr(rs.Fields("Jp").Value)
-            Dt6 = CStr(rs.Fields("JMp").Value)
+            Dt2 = rs.Fields("GkT").Value
+            Dt3 = rs.Fields("GkR").Value
+            Dt4 = rs.Fields("Mp").Value
+            Dt5 = rs.Fields("Jp").Value
+            Dt6 = rs.Fields("JMp").Value
             ' Every line ends with a trailing Tb, so splitting a line gives an empty last field.
             Dt = cID & Tb & Dt1 & Tb & Dt2 & Tb & Dt3 & Tb & Dt4 & Tb & Dt5 & Tb & Dt6 & Tb
             Print(fileNo, Dt & vbCrLf)

@@ -22,7 +22,7 @@ Public Class StartMDI_JB2
         If OpenMakerOdC = 1 Then Exit Sub
         sGoR0 = InputBox("ギリシア語の単語を入力してください。", jcbr)
         If sGoR0 = "" Then Exit Sub
-        Nstnb = CInt(Val(InputBox("単語の番号を入力してください。", jcbr)))
+        Nstnb = Val(InputBox("単語の番号を入力してください。", jcbr))
         ' The add-on's volumes are read from its folder only when it is registered.
         Call CheckQualenixDic()
         If instQualenix Then strQualenixDicPath = f & "QualenixDic2008"

@@ -76,7 +76,6 @@ Public Class frmQualenixDicForm
 
     Private Sub QualenixDicForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim sQualenix As String
-        Dim O0Da As String
         Dim ic As Integer
         ' Marks the form as loading for UseQualenixDicDb.
         OpenMakerOdC = 1
@@ -150,7 +149,6 @@ Public Class frmQualenixDicForm
         End Select
         ' The entry is found by its stnb number, passed as a quoted string.
         Data = "Select * From QualenixDicF1 Where stnb =" & Chr(34) & LTrim(Nstnb) & Chr(34)
-        O0Da = My.Application.Info.DirectoryPath
         FileLoc = strQualenixDicPath & "\Db\" & FileName
         ' The "a" database sits under the program folder; the others sit under strQualenixDicPath.
         If sQualenix = "a" Then
